@@ -1,0 +1,38 @@
+Imports JaldaVia.UI.Base
+Imports JaldaVia.UI.Base.Common
+
+Namespace UI.StorageAccount
+Public Class CreateAmazonS3
+
+    Private Sub BackupWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Me.Text = TitleBackupWizardDialog
+        RibbonFormCreate.Text = TitleCreateAmazonS3Dialog
+
+
+        PictureBoxLogo.Image = My.Resources.amazon_s3_icon48
+        ' This is the list's only item, so index 0 makes the computer name the default prefix.
+        ComboBoxPrefix.Items.Add(My.Computer.Name)
+        ComboBoxPrefix.SelectedIndex = 0
+        ComboBoxBucket.SelectedIndex = 0
+
+    End Sub
+    Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
+        Close()
+
+    End Sub
+
+    Private Sub ButtonCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCreate.Click
+        LaunchAmazonS3Website()
+    End Sub
+
+    Private Sub ComboBoxBucket_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles ComboBoxBucket.Enter
+        ' Item 0 is the "<Specify Bucket>" placeholder from the designer; clearing it lets the
+        ' user type a bucket name rather than edit the prompt.
+        If ComboBoxBucket.SelectedIndex = 0 Then
+            ComboBoxBucket.Text = ""
+        End If
+
+    End Sub
+End Class
+End Namespace
