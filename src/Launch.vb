@@ -106,7 +106,7 @@ Public Class Launch
     End Sub
 
     Private Sub LaunchCreateStorageAccount()
-        My.Forms.CreateStorageAccount.ShowDialog()
+        My.Forms.CreateAmazonS3.ShowDialog()
     End Sub
 
     Private Sub LaunchCreateS3Account()
@@ -189,8 +189,7 @@ Public Class Launch
 
     Private Sub RibbonForm_RibbonApplicationMenuItemClick(ByVal sender As Object, ByVal e As PureComponents.ActionSet.RibbonUI.RibbonMenuItemEventArgs) Handles RibbonForm.RibbonApplicationMenuItemClick
         If e.MenuItem Is Me.RibbonMenuTopLevelItemClose Then
-            ' Only hides the application menu; the form stays open.
-            Me.RibbonForm.ApplicationButton.Hide()
+            Me.Close()
         ElseIf e.MenuItem Is Me.RibbonMenuItemLaunchBackupWizard Then
             LaunchBackupWizard()
         ElseIf e.MenuItem Is Me.RibbonMenuItemLaunchRestoreWizard Then

@@ -6,7 +6,7 @@ Public Class CreateAmazonS3
 
     Private Sub BackupWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Me.Text = TitleBackupWizardDialog
+        Me.Text = TitleCreateAmazonS3Dialog
         RibbonFormCreate.Text = TitleCreateAmazonS3Dialog
 
 
@@ -20,6 +20,20 @@ Public Class CreateAmazonS3
     Private Sub ButtonCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCancel.Click
         Close()
 
+    End Sub
+
+    ''' <summary>
+    ''' Saves the account as typed, and the SSL choice, in My.Settings.
+    ''' </summary>
+    Private Sub ButtonOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOK.Click
+        My.Settings.S3DisplayName = EditBoxDisplayName.Text
+        My.Settings.S3AccessKey = EditBoxAccessKey.Text
+        My.Settings.S3SecretKey = EditBoxSecretKey.Text
+        My.Settings.S3Bucket = ComboBoxBucket.Text
+        My.Settings.S3Prefix = ComboBoxPrefix.Text
+        My.Settings.S3UseSsl = CheckBoxSSL.Checked
+        My.Settings.Save()
+        Close()
     End Sub
 
     Private Sub ButtonCreate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonCreate.Click

@@ -1,0 +1,64 @@
+Namespace UI.TabViews
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class StorageAccount
+    Inherits JaldaVia.UI.Base.BaseTabViewControl
+
+    'UserControl overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.LabelTitle = New System.Windows.Forms.Label
+        Me.AmazonS3DirectoryExplorerAccount = New JaldaVia.UI.Controls.AmazonS3DirectoryExplorer
+        Me.SuspendLayout()
+        '
+        'LabelTitle
+        '
+        Me.LabelTitle.AutoSize = True
+        Me.LabelTitle.Font = New System.Drawing.Font("Tahoma", 12.0!, System.Drawing.FontStyle.Bold)
+        Me.LabelTitle.Location = New System.Drawing.Point(21, 21)
+        Me.LabelTitle.Name = "LabelTitle"
+        Me.LabelTitle.Text = "Storage Account"
+        '
+        'AmazonS3DirectoryExplorerAccount
+        '
+        Me.AmazonS3DirectoryExplorerAccount.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.AmazonS3DirectoryExplorerAccount.Location = New System.Drawing.Point(21, 55)
+        Me.AmazonS3DirectoryExplorerAccount.Name = "AmazonS3DirectoryExplorerAccount"
+        Me.AmazonS3DirectoryExplorerAccount.Size = New System.Drawing.Size(685, 400)
+        Me.AmazonS3DirectoryExplorerAccount.TabIndex = 1
+        Me.Controls.Add(Me.AmazonS3DirectoryExplorerAccount)
+        '
+        'StorageAccount
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.Controls.Add(Me.LabelTitle)
+        Me.Name = "StorageAccount"
+        Me.Size = New System.Drawing.Size(727, 467)
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents LabelTitle As System.Windows.Forms.Label
+    Friend WithEvents AmazonS3DirectoryExplorerAccount As JaldaVia.UI.Controls.AmazonS3DirectoryExplorer
+
+End Class
+End Namespace

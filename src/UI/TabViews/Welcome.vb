@@ -1,0 +1,8 @@
+Namespace UI.TabViews
+''' <summary>
+''' The welcome view: what the program does.
+''' </summary>
+Public Class Welcome
+
+End Class
+End Namespace
