@@ -82,6 +82,20 @@ Public Class ExplorerTests
         Pump()
         Assert.Equal("", dialog.ComboBoxBucket.Text)
 
+        ' The desktop's browser opener, replaced by one that notes the address it is given.
+        Dim opener As String = Path.Combine(Path.GetTempPath(), "jaldavia-opener-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(opener)
+        Dim opened As String = Path.Combine(opener, "opened.txt")
+        File.WriteAllText(Path.Combine(opener, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" > " & opened & vbLf)
+        Process.Start("chmod", "+x " & Path.Combine(opener, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", opener & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+        dialog.ButtonCreate.PerformClick()
+        Dim waited As Stopwatch = Stopwatch.StartNew()
+        Do Until File.Exists(opened) OrElse waited.Elapsed.TotalSeconds > 10
+            Threading.Thread.Sleep(100)
+        Loop
+        Assert.Equal(UI.Base.Common.AmazonS3Website, File.ReadAllText(opened).Trim())
+
         dialog.EditBoxDisplayName.Text = "Office"
         dialog.EditBoxAccessKey.Text = "test"
         dialog.EditBoxSecretKey.Text = "test"

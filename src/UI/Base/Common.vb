@@ -15,7 +15,12 @@ Namespace UI.Base
         ''' Opens Amazon's S3 page, where an account is created, in the desktop's browser.
         ''' </summary>
         Public Sub LaunchAmazonS3Website()
-            Process.Start(AmazonS3Website)
+            If Environment.OSVersion.Platform = PlatformID.Unix Then
+                ' Mono's shell execute does not reach the desktop's opener, so it is called by name.
+                Process.Start("xdg-open", AmazonS3Website)
+            Else
+                Process.Start(AmazonS3Website)
+            End If
         End Sub
 
     End Module
