@@ -33,7 +33,7 @@ Namespace ActionSet.RibbonUI
             launcher.Dock = DockStyle.Right
             launcher.Width = 18
             launcher.FlatStyle = FlatStyle.Flat
-            launcher.Text = "↘"
+            launcher.Text = "..."
             AddHandler launcher.Click, Sub() RaiseEvent DialogLauncherClick(Me, EventArgs.Empty)
             footer.Dock = DockStyle.Bottom
             footer.Height = 18
