@@ -81,15 +81,12 @@ Namespace My
             End Set
         End Property
 
-        <Global.System.Configuration.UserScopedSettingAttribute(), _
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(), _
          Global.System.Configuration.DefaultSettingValueAttribute("s3.amazonaws.com")> _
-        Public Property S3ServiceAddress() As String
+        Public ReadOnly Property S3ServiceAddress() As String
             Get
                 Return CType(Me("S3ServiceAddress"), String)
             End Get
-            Set(ByVal value As String)
-                Me("S3ServiceAddress") = value
-            End Set
         End Property
     End Class
 

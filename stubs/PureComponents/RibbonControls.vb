@@ -5,10 +5,19 @@ Imports PureComponents.ActionSet.Items
 
 Namespace ActionSet.RibbonUI
 
-    ''' <summary>One ribbon tab: its Text is the header, its controls are its group panels.</summary>
+    ''' <summary>One ribbon tab: its Text is the header, its controls are its group panels, in a row.</summary>
     Public Class RibbonTab
         Inherits Panel
         Implements ISupportInitialize
+
+        Protected Overrides Sub OnLayout(ByVal levent As LayoutEventArgs)
+            Dim left As Integer = 3
+            For Each group As Control In Controls
+                group.Location = New Point(left, 3)
+                left += group.Width + 3
+            Next
+            MyBase.OnLayout(levent)
+        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

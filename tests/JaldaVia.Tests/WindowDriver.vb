@@ -57,7 +57,7 @@ Friend Module WindowDriver
 
     ''' <summary>Saves an account for the S3 stand-in, as CreateAmazonS3's OK does.</summary>
     Friend Sub SaveStandInAccount(ByVal bucket As String, ByVal prefix As String)
-        Settings.S3ServiceAddress = S3StandIn
+        Settings()("S3ServiceAddress") = S3StandIn
         Settings.S3UseSsl = False
         Settings.S3AccessKey = "test"
         Settings.S3SecretKey = "test"
