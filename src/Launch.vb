@@ -38,7 +38,7 @@ Public Class Launch
         Select Case ActiveTabText
             Case "Welcome"
 
-                If Me.Dashboard Is Nothing Then
+                If Me.DashboardWelcome Is Nothing Then
                     Me.DashboardWelcome = New JaldaVia.UI.TabViews.Welcome
                     Me.DashboardWelcome.Location = New Point(0, 0)
                     Me.DashboardWelcome.Dock = System.Windows.Forms.DockStyle.Fill

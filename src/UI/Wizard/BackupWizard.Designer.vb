@@ -10,6 +10,12 @@ Partial Class BackupWizard
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' Pages that are off the panel are not the form's children, so they are disposed here.
+            If disposing Then
+                For Each page As Control In New Control() {BackupWelcome, BackupSelectAccount, BackupSelectSource, BackupAdvanceFilter, BackupCompressionOption, BackupPurgeOption, BackupScheduleOption, BackupNotification, BackupPlanName, BackupSummary, BackupFinish}
+                    If page IsNot Nothing Then page.Dispose()
+                Next
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try

@@ -10,6 +10,12 @@ Partial Class RestoreWizard
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
+            ' Pages that are off the panel are not the form's children, so they are disposed here.
+            If disposing Then
+                For Each page As Control In New Control() {RestoreWelcome, RestoreSelectAccount, RestoreSelectSource, RestoreSelectDestination, RestoreSummary, RestoreFinish}
+                    If page IsNot Nothing Then page.Dispose()
+                Next
+            End If
         Finally
             MyBase.Dispose(disposing)
         End Try
