@@ -118,11 +118,11 @@ Public Class Launch
 #Region " Events "
 
 
-    Private Sub Ribbon1_ActiveTabChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonForm.ActiveTabChanged
+    Private Sub RibbonForm_ActiveTabChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonForm.ActiveTabChanged
         ActiveTabInterface(RibbonForm.ActiveTab.Text)
     End Sub
 
-    Private Sub Ribbon1_RibbonApplicationMenuExitButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonForm.RibbonApplicationMenuExitButtonClick
+    Private Sub RibbonForm_RibbonApplicationMenuExitButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonForm.RibbonApplicationMenuExitButtonClick
         ' Ends the message loop for every open form, not just this one.
         System.Windows.Forms.Application.Exit()
     End Sub

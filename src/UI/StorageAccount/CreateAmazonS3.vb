@@ -4,7 +4,7 @@ Imports JaldaVia.UI.Base.Common
 Namespace UI.StorageAccount
 Public Class CreateAmazonS3
 
-    Private Sub BackupWizard_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub CreateAmazonS3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = TitleCreateAmazonS3Dialog
         RibbonFormCreate.Text = TitleCreateAmazonS3Dialog

@@ -4,8 +4,8 @@ Namespace UI.Wizard
 Public Class RestoreWizard
 
     ''' <summary>
-    ''' Member order is the page order: Next and Back step CurrentView by one and test it against 0
-    ''' and 5, so Finish must stay last.
+    ''' Member order is the page order: Next and Back step CurrentView by one and test it against
+    ''' Welcome and Finish, so Welcome must stay first and Finish last.
     ''' </summary>
     Private Enum WizardViews
         Welcome
@@ -53,7 +53,7 @@ Public Class RestoreWizard
 
 #Region "Metodos Privados"
 
-    Private Sub BackupWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub RestoreWizard_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.Text = Base.Common.TitleRestoreWizardDialog
         Me.RibbonFormWizard.Text = Base.Common.TitleRestoreWizardDialog
 
@@ -83,7 +83,7 @@ Public Class RestoreWizard
         If ButtonNext.Text = "Finish" Then
             Me.Close()
             Me.Dispose()
-        ElseIf CurrentView < 5 Then
+        ElseIf CurrentView < WizardViews.Finish Then
             CurrentView += 1
             ActiveWizardView(CurrentView)
             ButtonBack.Enabled = True
@@ -93,8 +93,8 @@ Public Class RestoreWizard
     End Sub
 
     Private Sub ButtonBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonBack.Click
-        ' Stops at Welcome (0), the first page.
-        If CurrentView > 0 Then
+        ' Stops at Welcome, the first page.
+        If CurrentView > WizardViews.Welcome Then
             CurrentView -= 1
             ActiveWizardView(CurrentView)
             ButtonNext.Text = "Next"
