@@ -1,8 +1,8 @@
 Imports JaldaVia.UI.Controls
 
 ''' <summary>
-''' The backup sources on this computer (J5), the restore sources in S3 (J7), the S3 account dialog
-''' (J8) and the Storage Account view (J11). The S3 tests need the stand-in that .ci/run starts.
+''' The backup sources on this computer, the restore sources in S3, the S3 account dialog and the
+''' Storage Account view. The S3 tests need the stand-in that .ci/run starts.
 ''' </summary>
 Public Class ExplorerTests
 

@@ -1,7 +1,7 @@
 Imports JaldaVia.UI.TabViews
 
 ''' <summary>
-''' The main window: start (J1), views (J2), backup service (J3), backup schedule (J10), leaving (J12).
+''' The main window: start, views, backup service, backup schedule, leaving.
 ''' </summary>
 Public Class MainWindowTests
 

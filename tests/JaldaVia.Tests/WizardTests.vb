@@ -1,7 +1,7 @@
 Imports JaldaVia.UI.Wizard
 
 ''' <summary>
-''' The backup wizard (J4), the restore wizard (J6) and the options dialog (J9).
+''' The backup wizard, the restore wizard and the options dialog.
 ''' </summary>
 Public Class WizardTests
 
